@@ -139,11 +139,11 @@ Partial Public Class FormDestiny
         ' February's length rests only on whether the last two digits of the year returned for
         ' "EN" divide by 4. Double4Year is compared with the same division truncated by Int. "24"
         ' gives 6 against 6, so 29 days. "23" gives 5.75 against 5, so 28 days.
-        Dim Double4Year As Double = CInt(Right(YYYYEra(Year(Now).ToString, "EN"), 2)) / 4
+        Dim Double4Year As Double = CInt(Microsoft.VisualBasic.Right(YYYYEra(Year(Now).ToString, "EN"), 2)) / 4
         ' IIf evaluates all of its arguments, so the February test and the YYYYEra call run in
         ' every month. Only the chosen string, "30", "29", "28" or "31", reaches CInt.
         NowDay_ = CInt(IIf(TrueMonth30, EndDayOfMonth, IIf(TrueMonth2, _
-                                                           IIf(Double4Year = Int(CInt(Right(YYYYEra(Year(Now).ToString, "EN"), 2)) / 4), "29", "28"), "31")))
+                                                           IIf(Double4Year = Int(CInt(Microsoft.VisualBasic.Right(YYYYEra(Year(Now).ToString, "EN"), 2)) / 4), "29", "28"), "31")))
         ' The day heading shows the short month name and the Thai-era year of the month being
         ' drawn.
         LabelRasriDayJorn_2.Text = MMToMonthShortness(Now.Month, "TH") & " " & YYYYEra(Year(Now), "TH")

@@ -1,6 +1,9 @@
 Partial Class FormDestiny
     Inherits System.Windows.Forms.Form
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -745,7 +748,7 @@ Partial Class FormDestiny
         Me.LineShapeKenthHoraSastrList1 = New Microsoft.VisualBasic.PowerPacks.LineShape
         Me.TabPageHoraSastrBookCalendar = New System.Windows.Forms.TabPage
         Me.PanelBookCalendar = New System.Windows.Forms.Panel
-        Me.LinkLabelFengshuitown = New System.Windows.Forms.LinkLabel
+        Me.LinkLabelRennotra = New System.Windows.Forms.LinkLabel
         Me.PictureBoxBookCalendar = New System.Windows.Forms.PictureBox
         Me.LabelBookCalendar4 = New System.Windows.Forms.Label
         Me.LabelBookCalendar3 = New System.Windows.Forms.Label

@@ -312,7 +312,7 @@ Partial Public Class FormDestiny
         For _IndexMonth As Int16 = 1 To 12
             ComboBoxBirthMonth.Items.Add(MMToMonth(_IndexMonth.ToString, "TH"))
         Next
-        Dim _FileStreamYear As New System.IO.FileStream(_DriveDATA, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+        Dim _FileStreamYear As New System.IO.FileStream(_DriveCALENDAR, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
         Dim _StreamReaderYear As New System.IO.StreamReader(_FileStreamYear)
         Dim _YearInPartOld As String = ""
         Dim _YearInPartNew As String = ""

@@ -81,7 +81,7 @@ Partial Public Class FormDestiny
         Dim _DDBon As String = (_DayIndex Mod 10 + 1).ToString
         Dim _DDLang As String = (_DayIndex Mod 12 + 1).ToString
         Dim _TTLang As String = (((_HH + 1) \ 2) Mod 12 + 1).ToString
-        Dim _TTBon As String = (((CInt(_DDBon) - 1) Mod 5 * 2 + CInt(_TTLang) - 1) Mod 10 + 1).ToString
+        Dim _TTBon As String = ((((CInt(_DDBon) - 1) Mod 5) * 2 + CInt(_TTLang) - 1) Mod 10 + 1).ToString
 
         LabelRaSriYYBon.Text = _YYBon
         LabelRaSriYYLang.Text = _YYLang

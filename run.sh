@@ -20,13 +20,17 @@ layout() {
     cp "$ROOT"/001_Destiny/src/bin/Debug/*.dll "$ROOT"/001_Destiny/src/bin/Debug/DestinyPRO.exe* "$RUN/"
     cp "$ROOT"/002_Viewer/src/bin/Debug/Viewer.exe* "$RUN/"
     cp "$ROOT/001_Destiny/src/Destiny/SolarTerms.dat" "$RUN/Destiny\\SolarTerms.dat"
-    if [ -f "$ROOT/stubs/PrintProgram/bin/Debug/PrintProgram.exe" ]; then
-        cp "$ROOT/stubs/PrintProgram/bin/Debug/PrintProgram.exe" "$RUN/SINSAE.EXE"
-        cp "$ROOT/stubs/PrintProgram/bin/Debug/PrintProgram.exe" "$RUN/RALSAVO.EXE"
-    fi
-    for n in 1 2 3 4 5 6 7; do mkdir -p "$RUN/Destiny/Form$n\\"; done
+    # Mono finds the print program in the run folder and runs it in Destiny/FormN\ by its bare
+    # name, so a copy lies in both places.
+    for d in "" Form1 Form2 Form3 Form4 Form5 Form6 Form7 Form1BASIC Form3BASIC; do
+        f="$RUN/Destiny/$d\\"; [ -z "$d" ] && f="$RUN/"
+        mkdir -p "$f"
+        cp "$ROOT/stubs/PrintProgram/bin/Debug/PrintProgram.exe" "$f/SINSAE.EXE"
+        cp "$ROOT/stubs/PrintProgram/bin/Debug/PrintProgram.exe" "$f/RALSAVO.EXE"
+        chmod +x "$f/SINSAE.EXE" "$f/RALSAVO.EXE"
+    done
     cp "$ROOT/stubs/xdg-open" "$RUN/bin/xdg-open"
-    chmod +x "$RUN"/*.exe "$RUN"/*.EXE "$RUN/bin/xdg-open" 2>/dev/null || true
+    chmod +x "$RUN"/*.exe "$RUN/bin/xdg-open"
     # Blank placeholder art for every Destiny\*.dll image the code loads.
     for n in al bg chng cy ge1 ge2 na1 na2 na3 na4 na5 na6 na7 nb0 nb1 nb2 nb3 nb4 nb5 nb6 nb7 nb8 nb9 nbb nbd \
              op pi pr1 pr2 pr3 pr4 pr5 pr6 pr7 ra sa ti zoomin zoomout tb1 tb2 tb3 tb4 tb5 tb6 tb2_32 \
@@ -69,8 +73,8 @@ case "$1" in
         set +e
         timeout 1800 mono "$XUNIT" $(ls "$ROOT"/00*/tests/bin/Debug/*Tests.dll) -parallel none | tee "$RUN/test.log"
         [ -n "$XVFB" ] && kill "$XVFB"
-        total=$(grep -o 'Total: [0-9]*' "$RUN/test.log" | tail -n +1 | awk '{s+=$2} END {print s+0}')
-        bad=$(grep -o 'Errors: [0-9]*, Failed: [0-9]*' "$RUN/test.log" | awk -F'[ ,]+' '{s+=$2+$4} END {print s+0}')
+        total=$(grep -o 'Total: *[0-9]*' "$RUN/test.log" | awk '{s+=$2} END {print s+0}')
+        bad=$(grep -o 'Errors: *[0-9]*, Failed: *[0-9]*' "$RUN/test.log" | awk -F'[ ,]+' '{s+=$2+$4} END {print s+0}')
         echo "$((total - bad)) passed, $bad failed"
         [ "$bad" -eq 0 ] && [ "$total" -gt 0 ] ;;
     *)

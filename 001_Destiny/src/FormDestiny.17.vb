@@ -599,10 +599,10 @@ Partial Public Class FormDestiny
             TextBoxMemo.Text = ""
 
 
-            ' The memo file is "<_RunAsDrive>SINSAEOffice\<name>.MEM". Its lines are joined with
+            ' The memo file is "<_RunAsDrive>RALSAVOOffice\<name>.MEM". Its lines are joined with
             ' newlines, with no newline before the first line.
-            If File.Exists(_RunAsDrive & "SINSAEOffice\" & TextBoxName.Text & ".MEM") Then
-                rFile = New FileStream(_RunAsDrive & "SINSAEOffice\" & TextBoxName.Text & ".MEM", FileMode.Open, FileAccess.Read, FileShare.Read)
+            If File.Exists(_RunAsDrive & "RALSAVOOffice\" & TextBoxName.Text & ".MEM") Then
+                rFile = New FileStream(_RunAsDrive & "RALSAVOOffice\" & TextBoxName.Text & ".MEM", FileMode.Open, FileAccess.Read, FileShare.Read)
                 rStreamReader = New StreamReader(rFile)
                 rStr = ""
 

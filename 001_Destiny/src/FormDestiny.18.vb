@@ -54,10 +54,8 @@ Partial Public Class FormDestiny
                         _FSoutput.Close()
                     End Try
                     IO.File.Delete(_DriveDATA)
-                    ' RenameFile keeps the file's folder, so the new RALSAVODestiny.DAT appears
-                    ' beside TEMP.DAT. This replaces the data file only when _DriveDATA names that
-                    ' same folder.
-                    My.Computer.FileSystem.RenameFile(_NewFileEx, "RALSAVODestiny.DAT")
+                    ' The temporary file takes the data file's place under _DriveDATA.
+                    IO.File.Move(_NewFileEx, _DriveDATA)
                     ' The list entry is removed only after the file swap, so the list and the file
                     ' stay in step.
                     ListViewName.Items.Remove(ListViewName.SelectedItems.Item(0))

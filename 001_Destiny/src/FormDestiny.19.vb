@@ -55,7 +55,7 @@ Partial Public Class FormDestiny
 
     Private Sub ButtonPakeyLNJorn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPakeyLNJorn.Click
         If Len(Trim(TextBoxMemo.Text)) > 0 Then TextBoxMemo.Text += vbNewLine
-        TextBoxMemo.Text += "พ.ศ. " & YYYYEra(Now.Year.ToString, "TH") & " ... รับเหรียญ " & Pakey("บน", LabelRaSriLSBon.Text) & "/" & Pakey("ล่าง", LabelRaSriLSBon.Text) & " ภาคีลัคนาจร"
+        TextBoxMemo.Text += "พ.ศ. " & YYYYEra(Now.Year.ToString, "TH") & " ... รับเหรียญ " & Pakey("บน", LabelRaSriLNJornBon.Text) & "/" & Pakey("ล่าง", LabelRaSriLNJornLang.Text) & " ภาคีลัคนาจร"
     End Sub
 
     Private Sub ButtonPakeyMonthJorn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPakeyMonthJorn.Click

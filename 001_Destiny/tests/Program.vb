@@ -12,7 +12,8 @@ Public Module Program
                 If Path.GetFileName(f).StartsWith("C:\") Then File.Delete(f)
             Next
         End If
-        Dim form As New FormDestiny()
+        ' The program's own instance, the one its other forms refer to.
+        Dim form As FormDestiny = My.MyProject.Forms.FormDestiny
         form.Show()
         Pump()
         Return form

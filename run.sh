@@ -53,8 +53,8 @@ printer() {
     sed -i "s|^Out .*|Out $RUN/PDF|" /etc/cups/cups-pdf.conf
     mkdir -p /run/cups
     pgrep -x cupsd >/dev/null || cupsd
+    until lpstat -r 2>/dev/null | grep -q "scheduler is running"; do sleep 1; done
     if ! lpstat -d 2>/dev/null | grep -q PDF; then
-        sleep 1
         lpadmin -p PDF -v cups-pdf:/ -E -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
         lpadmin -d PDF
     fi

@@ -11,8 +11,7 @@ Public Class AnalysisTests
 
     ' Shows the form and computes a birth chart (ชาย 15 ม.ค. 2527 09.00) as a user would.
     Private Shared Function Open() As FormDestiny
-        Dim f As New FormDestiny()
-        f.Show()
+        Dim f As FormDestiny = Started()
         Compute(f, "15", "มกราคม", "2527", "09.00 - 10.59 น.", True)
         Return f
     End Function

@@ -61,6 +61,8 @@ Public Class InputTests
         Click(Form.ButtonDestinyCustomizeSave)
         Assert.Equal({"RichMode", "Code", "Vertical", "Form2", "สุขภาพ", "Yes", "No", "Yes"}, File.ReadAllLines(Ini))
 
+        ' The next start of the program.
+        Form.Dispose()
         Using f As FormDestiny = Started(False)
             Pump(300)
             Assert.True(f.PanelRichMode.Visible And Not f.PanelClassicMode.Visible)

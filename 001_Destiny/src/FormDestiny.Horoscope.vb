@@ -72,8 +72,8 @@ Partial Public Class FormDestiny
             _SpringIndex -= 1
         Loop
         Dim _YearCN As Integer = CInt(Strings.Left(LargeFestivals()(_SpringIndex), 4))
-        Dim _YYBon As String = ((_YearCN - 4) Mod 10 + 1).ToString
-        Dim _YYLang As String = ((_YearCN - 4) Mod 12 + 1).ToString
+        Dim _YYBon As String = RaSriYYBon(_YearCN)
+        Dim _YYLang As String = RaSriYYLang(_YearCN)
         Dim _MMLang As String = CInt(Mid(LargeFestivals()(_Festival), 13, 2)).ToString
         Dim _MMBon As String = RaSriMMBon(_YYBon, _MMLang)
         'วันเปลี่ยนเวลา 23.00 น. (1 ม.ค. 1900 คือ 甲戌)

@@ -12,18 +12,13 @@ Public Class AnalysisTests
     ' Shows the form and computes a birth chart (ชาย 15 ม.ค. 2527 09.00) as a user would.
     Private Shared Function Open() As FormDestiny
         Dim f As FormDestiny = Started()
-        Compute(f, "15", "มกราคม", "2527", "09.00 - 10.59 น.", True)
+        Compute(f, "15", "มกราคม", "2527", 5, True)
         Return f
     End Function
 
-    Private Shared Sub Compute(f As FormDestiny, day As String, month As String, year As String, time As String, male As Boolean)
+    Private Shared Sub Compute(f As FormDestiny, day As String, month As String, year As String, slot As Integer, male As Boolean)
         If f.PanelDestinyDisplay.Visible Then f.ButtonToInputHoroscope.PerformClick()
-        f.ComboBoxBirthDay.Text = day
-        f.ComboBoxBirthMonth.Text = month
-        f.ComboBoxBirthYear.Text = year
-        f.ComboBoxBirthTime.Text = time
-        f.RadioButtonGenderMale.Checked = male
-        f.RadioButtonGenderFemale.Checked = Not male
+        Enter(f, day, month, year, slot, "9", male)
         f.ButtonToHoroscope.PerformClick()
     End Sub
 
@@ -184,7 +179,7 @@ Public Class AnalysisTests
                 If p.Text = tab Then page = p
             Next
             Dim first As String = Texts(page)
-            Compute(f, "4", "สิงหาคม", "2543", "13.00 - 14.59 น.", False)
+            Compute(f, "4", "สิงหาคม", "2543", 7, False)
             Assert.NotEqual(first, Texts(page))
         End Using
     End Sub

@@ -10,11 +10,7 @@ Public Class ChartTests
 
     ' The first chart of the known charts: male, 15 January 2530, 11.00, conception 9.
     Private Sub Compute()
-        Form.ComboBoxBirthDay.Text = "15"
-        Form.ComboBoxBirthMonth.Text = "มกราคม"
-        Form.ComboBoxBirthYear.Text = "2530"
-        Form.ComboBoxBirthTime.SelectedIndex = 6
-        Form.ComboBoxBirthConception.Text = "9"
+        Enter(Form, "15", "มกราคม", "2530", 6, "9", True)
         Form.ButtonToHoroscope.PerformClick()
     End Sub
 

@@ -10,12 +10,7 @@ Public Class HandoffTests
 
     ' ชาย 15 ม.ค. 2530 11.00 น., ปฏิสนธิ 9 (the chart of HoroscopeTests), named สมชาย.
     Public Sub New()
-        Form.ComboBoxBirthDay.Text = "15"
-        Form.ComboBoxBirthMonth.Text = "มกราคม"
-        Form.ComboBoxBirthYear.Text = "2530"
-        Form.ComboBoxBirthTime.SelectedIndex = 6
-        Form.ComboBoxBirthConception.Text = "9"
-        Form.RadioButtonGenderMale.Checked = True
+        Enter(Form, "15", "มกราคม", "2530", 6, "9", True)
         Form.TextBoxName.Text = "สมชาย"
         Form.ButtonToHoroscope.PerformClick()
     End Sub

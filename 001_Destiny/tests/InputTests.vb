@@ -84,12 +84,7 @@ Public Class InputTests
 
     <Fact>
     Public Sub RichModeTakesTheClassicFieldsAndClassicComesBack()
-        Form.ComboBoxBirthDay.Text = "5"
-        Form.ComboBoxBirthMonth.Text = "ธันวาคม"
-        Form.ComboBoxBirthYear.Text = "2543"
-        Form.ComboBoxBirthTime.SelectedIndex = 7
-        Form.ComboBoxBirthConception.Text = "7"
-        Form.RadioButtonGenderFemale.Checked = True
+        Enter(Form, "5", "ธันวาคม", "2543", 7, "7", False)
         Click(Form.LabelRichMode)
         Assert.True(Form.PanelRichMode.Visible And Not Form.PanelClassicMode.Visible And Form.LabelRichMode.Font.Bold)
         Assert.Equal({"5", "12", "2543", "13-14.59 น.", "7", "หญิง"},

@@ -10,13 +10,7 @@ Public Class PersonTests
     End Sub
 
     Private Sub Save(name As String, day As String, month As String, year As String, time As Integer, male As Boolean)
-        Form.ComboBoxBirthDay.Text = day
-        Form.ComboBoxBirthMonth.Text = month
-        Form.ComboBoxBirthYear.Text = year
-        Form.ComboBoxBirthTime.SelectedIndex = time
-        Form.ComboBoxBirthConception.Text = "7"
-        Form.RadioButtonGenderMale.Checked = male
-        Form.RadioButtonGenderFemale.Checked = Not male
+        Enter(Form, day, month, year, time, "7", male)
         Form.TextBoxName.Text = name
         Answer(DialogResult.OK)
         Form.ButtonSave.PerformClick()

@@ -19,6 +19,19 @@ Public Module Program
         Return form
     End Function
 
+    ''' <summary>
+    ''' Enters birth data in the classic fields; slot is the index of the time range.
+    ''' </summary>
+    Public Sub Enter(form As FormDestiny, day As String, month As String, year As String, slot As Integer, conception As String, male As Boolean)
+        form.ComboBoxBirthDay.Text = day
+        form.ComboBoxBirthMonth.Text = month
+        form.ComboBoxBirthYear.Text = year
+        form.ComboBoxBirthTime.SelectedIndex = slot
+        form.ComboBoxBirthConception.Text = conception
+        form.RadioButtonGenderMale.Checked = male
+        form.RadioButtonGenderFemale.Checked = Not male
+    End Sub
+
     Public Sub Pump(Optional ms As Integer = 0)
         Dim t As Date = Now.AddMilliseconds(ms)
         Do

@@ -201,10 +201,9 @@ Partial Public Class FormDestiny
             LabelEventAge.Text = CInt(LabelEventAge.Text) + 1
             LabelEventRasriYYJornBon.Text = RaSriBonIncrease(LabelEventRasriYYJornBon.Text, 1)
             LabelEventRasriYYJornLang.Text = RaSriLangIncrease(LabelEventRasriYYJornLang.Text, 1)
-            ' The ascendant-transit labels are derived from the year-transit labels that were just
-            ' updated, so those two lines must stay after the year updates.
-            LabelEventRasriLNJornBon.Text = RaSriBonIncrease(LabelEventRasriYYJornBon.Text, 1)
-            LabelEventRasriLNJornLang.Text = RaSriLangIncrease(LabelEventRasriYYJornLang.Text, 1)
+            ' The ascendant transit steps back one sign a year, as at compute time.
+            LabelEventRasriLNJornBon.Text = RaSriBonDecrease(LabelEventRasriLNJornBon.Text, 1)
+            LabelEventRasriLNJornLang.Text = RaSriLangDecrease(LabelEventRasriLNJornLang.Text, 1)
         Else
             ' Stepping down is allowed only while the age stays above zero. For example, at age 1
             ' a step down changes nothing and the spinner snaps back to the birth year. Setting
@@ -214,8 +213,8 @@ Partial Public Class FormDestiny
                 LabelEventAge.Text = CInt(LabelEventAge.Text) - 1
                 LabelEventRasriYYJornBon.Text = RaSriBonDecrease(LabelEventRasriYYJornBon.Text, 1)
                 LabelEventRasriYYJornLang.Text = RaSriLangDecrease(LabelEventRasriYYJornLang.Text, 1)
-                LabelEventRasriLNJornBon.Text = RaSriBonDecrease(LabelEventRasriYYJornBon.Text, 1)
-                LabelEventRasriLNJornLang.Text = RaSriLangDecrease(LabelEventRasriYYJornLang.Text, 1)
+                LabelEventRasriLNJornBon.Text = RaSriBonIncrease(LabelEventRasriLNJornBon.Text, 1)
+                LabelEventRasriLNJornLang.Text = RaSriLangIncrease(LabelEventRasriLNJornLang.Text, 1)
             Else
                 NumericUpDownYearEvent.Value = CInt(ComboBoxBirthYear.Text)
             End If

@@ -121,6 +121,14 @@ Public Class ChartTests
         Assert.Equal({(year + 1).ToString, (age + 1).ToString}, {Form.LabelEventYear.Text, Form.LabelEventAge.Text})
         Assert.Equal(RaSriBonIncrease(Split(yy, "/")(0), 1) & "/" & RaSriLangIncrease(Split(yy, "/")(1), 1),
                      Form.LabelEventRasriYYJornBon.Text & "/" & Form.LabelEventRasriYYJornLang.Text)
+        ' The ascendant transit is the compute-time rule for the new age, and stepping back
+        ' returns to the start.
+        Assert.Equal(RaSriBonDecrease(Form.LabelRaSriLNBon.Text, age) & "/" & RaSriLangDecrease(Form.LabelRaSriLNLang.Text, age),
+                     Form.LabelEventRasriLNJornBon.Text & "/" & Form.LabelEventRasriLNJornLang.Text)
+        Form.NumericUpDownYearEvent.Value = year
+        Assert.Equal(RaSriBonDecrease(Form.LabelRaSriLNBon.Text, age - 1) & "/" & RaSriLangDecrease(Form.LabelRaSriLNLang.Text, age - 1),
+                     Form.LabelEventRasriLNJornBon.Text & "/" & Form.LabelEventRasriLNJornLang.Text)
+        Form.NumericUpDownYearEvent.Value = year + 1
         ' March is the month of the rabbit, 4.
         Form.NumericUpDownMonthEvent.Value = 3
         Assert.Equal("4", Form.LabelEventRasriMMJornLang.Text)

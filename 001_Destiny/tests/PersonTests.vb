@@ -87,6 +87,26 @@ Public Class PersonTests
     End Sub
 
     <Fact>
+    Public Sub KeepsAndSelectsBuddhistEraYearsWhileChristianEraIsChosen()
+        Click(Form.RadioButtonYearKH)
+        Save("E", "4", "June", "1990", 6, True)
+        Assert.Equal({"0406253311070;E"}, File.ReadAllLines(Names))
+        Click(Form.LabelRichMode)
+        Form.ButtonNameTouch.PerformClick()
+        Pick("E")
+        Form.ButtonSelectName.PerformClick()
+        Assert.Contains("4 มิถุนายน พ.ศ. 2533 ", Form.LabelToHoroscope1.Text)
+        ' Found by a search while ค.ศ. is chosen.
+        Form.ButtonToInputHoroscope.PerformClick()
+        Click(Form.RadioButtonYearKH)
+        Form.ButtonNameTouch.PerformClick()
+        Form.TextBoxSearchName.Text = "E"
+        Form.ButtonSearchName.PerformClick()
+        Form.ButtonToHoroscope.PerformClick()
+        Assert.Contains("4 มิถุนายน พ.ศ. 2533 ", Form.LabelToHoroscope1.Text)
+    End Sub
+
+    <Fact>
     Public Sub KeepsAMemoAndBringsItBackWithThePerson()
         Save("D", "4", "เมษายน", "2534", 4, True)
         Form.TextBoxMemo.Text = "นัดหมาย"

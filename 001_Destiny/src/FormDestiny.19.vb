@@ -359,7 +359,7 @@ Partial Public Class FormDestiny
 
     Private Sub ButtonQmZoomout_Click(sender As Object, e As EventArgs) Handles ButtonQmZoomout.Click
         WebBrowserQimenDunjia.Focus()
-        SendKeys.Send("^{-}")
+        SendKeys.Send("^-")
         SendKeys.Send("^-")
     End Sub
 
@@ -367,12 +367,22 @@ Partial Public Class FormDestiny
         ' The query string is built from the raw combo box text. The time parameter takes the
         ' first two characters of the birth time, so "08:30" is sent as "08". Gender is sent as
         ' the Thai word chosen by the radio button.
-        System.Diagnostics.Process.Start("https://horoscope.example/destiny/destiny.aspx?dd=" & ComboBoxBirthDay.Text & "&mm=" & MonthToMM(ComboBoxBirthMonth.Text, "TH") & "&yyyy=" & ComboBoxBirthYear.Text & "&tt=" & Microsoft.VisualBasic.Left(ComboBoxBirthTime.Text, 2) & "&conception=" & ComboBoxBirthConception.Text & "&gender=" & IIf(RadioButtonGenderMale.Checked, "ชาย", "หญิง").ToString & "&display=%E0%B9%81%E0%B8%AA%E0%B8%94%E0%B8%87%E0%B8%9C%E0%B8%A5%E0%B9%80%E0%B8%9B%E0%B9%87%E0%B8%99%E0%B8%AD%E0%B8%B1%E0%B8%81%E0%B8%A9%E0%B8%A3%E0%B8%88%E0%B8%B5%E0%B8%99")
+        OpenPage("https://horoscope.example/destiny/destiny.aspx?dd=" & ComboBoxBirthDay.Text & "&mm=" & MonthToMM(ComboBoxBirthMonth.Text, "TH") & "&yyyy=" & ComboBoxBirthYear.Text & "&tt=" & Microsoft.VisualBasic.Left(ComboBoxBirthTime.Text, 2) & "&conception=" & ComboBoxBirthConception.Text & "&gender=" & IIf(RadioButtonGenderMale.Checked, "ชาย", "หญิง").ToString & "&display=%E0%B9%81%E0%B8%AA%E0%B8%94%E0%B8%87%E0%B8%9C%E0%B8%A5%E0%B9%80%E0%B8%9B%E0%B9%87%E0%B8%99%E0%B8%AD%E0%B8%B1%E0%B8%81%E0%B8%A9%E0%B8%A3%E0%B8%88%E0%B8%B5%E0%B8%99")
+    End Sub
+
+    ' Opens a page in the system browser; where the shell cannot open a URL itself, as under
+    ' Mono, the page goes to xdg-open.
+    Private Sub OpenPage(ByVal url As String)
+        Try
+            System.Diagnostics.Process.Start(url)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", """" & url & """")
+        End Try
     End Sub
 
     Private Sub ButtonQimenOnline_Click(sender As Object, e As EventArgs) Handles ButtonQimenOnline.Click
         ' Same parameters as the horoscope page, but without the display option.
-        System.Diagnostics.Process.Start("https://horoscope.example/preview/destiny/bazi.aspx?dd=" & ComboBoxBirthDay.Text & "&mm=" & MonthToMM(ComboBoxBirthMonth.Text, "TH") & "&yyyy=" & ComboBoxBirthYear.Text & "&tt=" & Microsoft.VisualBasic.Left(ComboBoxBirthTime.Text, 2) & "&conception=" & ComboBoxBirthConception.Text & "&gender=" & IIf(RadioButtonGenderMale.Checked, "ชาย", "หญิง").ToString)
+        OpenPage("https://horoscope.example/preview/destiny/bazi.aspx?dd=" & ComboBoxBirthDay.Text & "&mm=" & MonthToMM(ComboBoxBirthMonth.Text, "TH") & "&yyyy=" & ComboBoxBirthYear.Text & "&tt=" & Microsoft.VisualBasic.Left(ComboBoxBirthTime.Text, 2) & "&conception=" & ComboBoxBirthConception.Text & "&gender=" & IIf(RadioButtonGenderMale.Checked, "ชาย", "หญิง").ToString)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

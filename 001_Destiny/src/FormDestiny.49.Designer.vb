@@ -330,7 +330,7 @@ Partial Class FormDestiny
         Me.LabelConceptionTouch.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LabelConceptionTouch.Location = New System.Drawing.Point(55, 215)
         Me.LabelConceptionTouch.Name = "LabelConceptionTouch"
-        Me.LabelConceptionTouch.Size = New System.Drawing.Size(140, 40)
+        Me.LabelConceptionTouch.Size = New System.Drawing.Size(140, 50)
         Me.LabelConceptionTouch.TabIndex = 9
         Me.LabelConceptionTouch.Text = "ปฏิสนธิ"
         Me.LabelConceptionTouch.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -341,7 +341,7 @@ Partial Class FormDestiny
         Me.LabelTimeTouch.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LabelTimeTouch.Location = New System.Drawing.Point(55, 165)
         Me.LabelTimeTouch.Name = "LabelTimeTouch"
-        Me.LabelTimeTouch.Size = New System.Drawing.Size(140, 40)
+        Me.LabelTimeTouch.Size = New System.Drawing.Size(140, 50)
         Me.LabelTimeTouch.TabIndex = 8
         Me.LabelTimeTouch.Text = "เวลา"
         Me.LabelTimeTouch.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -352,7 +352,7 @@ Partial Class FormDestiny
         Me.LabelYearTouch.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LabelYearTouch.Location = New System.Drawing.Point(55, 115)
         Me.LabelYearTouch.Name = "LabelYearTouch"
-        Me.LabelYearTouch.Size = New System.Drawing.Size(140, 40)
+        Me.LabelYearTouch.Size = New System.Drawing.Size(140, 50)
         Me.LabelYearTouch.TabIndex = 7
         Me.LabelYearTouch.Text = "ปี"
         Me.LabelYearTouch.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -363,7 +363,7 @@ Partial Class FormDestiny
         Me.LabelMonthTouch.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LabelMonthTouch.Location = New System.Drawing.Point(55, 65)
         Me.LabelMonthTouch.Name = "LabelMonthTouch"
-        Me.LabelMonthTouch.Size = New System.Drawing.Size(140, 40)
+        Me.LabelMonthTouch.Size = New System.Drawing.Size(140, 50)
         Me.LabelMonthTouch.TabIndex = 6
         Me.LabelMonthTouch.Text = "เดือน"
         Me.LabelMonthTouch.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -374,7 +374,7 @@ Partial Class FormDestiny
         Me.LabelDayTouch.Font = New System.Drawing.Font("Tahoma", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.LabelDayTouch.Location = New System.Drawing.Point(55, 15)
         Me.LabelDayTouch.Name = "LabelDayTouch"
-        Me.LabelDayTouch.Size = New System.Drawing.Size(140, 40)
+        Me.LabelDayTouch.Size = New System.Drawing.Size(140, 50)
         Me.LabelDayTouch.TabIndex = 5
         Me.LabelDayTouch.Text = "วัน"
         Me.LabelDayTouch.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -108,6 +108,27 @@ Public Class HandoffTests
     End Sub
 
     <Fact>
+    Public Sub OnlineButtonsGiveTheBrowserThePageOfTheInput()
+        File.Delete("browser.txt")
+        Click(Form.ButtonDestinyOnline)
+        Click(Form.ButtonQimenOnline)
+        Dim t As Date = Now.AddSeconds(10)
+        Do Until File.Exists("browser.txt") AndAlso File.ReadAllLines("browser.txt").Length = 2 OrElse Now > t
+            Pump(100)
+        Loop
+        Assert.Equal({"https://horoscope.example/destiny/destiny.aspx?dd=15&mm=1&yyyy=2530&tt=11&conception=9&gender=ชาย&display=%E0%B9%81%E0%B8%AA%E0%B8%94%E0%B8%87%E0%B8%9C%E0%B8%A5%E0%B9%80%E0%B8%9B%E0%B9%87%E0%B8%99%E0%B8%AD%E0%B8%B1%E0%B8%81%E0%B8%A9%E0%B8%A3%E0%B8%88%E0%B8%B5%E0%B8%99",
+                      "https://horoscope.example/preview/destiny/bazi.aspx?dd=15&mm=1&yyyy=2530&tt=11&conception=9&gender=ชาย"},
+                     File.ReadAllLines("browser.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub QimenZoomButtonsKeepDestinyRunning()
+        Click(Form.ButtonQmZoomin)
+        Click(Form.ButtonQmZoomout)
+        Assert.True(Form.Visible)
+    End Sub
+
+    <Fact>
     Public Sub NewChartStartsASecondDestiny()
         Click(Form.ButtonNewProgramDestiny)
         Dim second As Process = Child("DestinyPRO.exe")

@@ -252,9 +252,9 @@ Partial Public Class FormDestiny
                 Try
                     ' Record layout is DD MM YYYY HH CC G;Name. For example, day 5, month 12, year
                     ' 2543, time "14...", conception 7 and female give "0512254314071;Name". The
-                    ' year is written in the Buddhist era, whichever era is shown. OpenName reads the gender digit at character 13, which only
-                    ' lines up when the year has four digits and the time text starts with two
-                    ' digits.
+                    ' year is written in the Buddhist era, whichever era is shown. OpenName reads
+                    ' the gender digit at character 13, which only lines up when the year has four
+                    ' digits and the time text starts with two digits.
                     WriteNameIOStream.WriteLine(IIf(Len(ComboBoxBirthDay.Text) = 1, "0" & ComboBoxBirthDay.Text, ComboBoxBirthDay.Text).ToString & (IIf(Len(IIf(RadioButtonYearPH.Checked = True, MonthToMM(ComboBoxBirthMonth.Text, "TH"), MonthToMM(ComboBoxBirthMonth.Text, "EN")).ToString) = 1, "0" & IIf(RadioButtonYearPH.Checked = True, MonthToMM(ComboBoxBirthMonth.Text, "TH"), MonthToMM(ComboBoxBirthMonth.Text, "EN")).ToString, IIf(RadioButtonYearPH.Checked = True, MonthToMM(ComboBoxBirthMonth.Text, "TH"), MonthToMM(ComboBoxBirthMonth.Text, "EN")).ToString)).ToString & YYYYEra(ComboBoxBirthYear.Text, "TH") & Strings.Left(ComboBoxBirthTime.Text, 2) & IIf(Len(ComboBoxBirthConception.Text) = 1, "0" & ComboBoxBirthConception.Text, ComboBoxBirthConception.Text).ToString & (IIf(RadioButtonGenderMale.Checked = True, "0", "1")).ToString & ";" & TextBoxName.Text)
                     MessageBox.Show("บันทึกข้อมูลเรียบร้อยแล้ว", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -79,6 +79,7 @@ Partial Public Class FormDestiny
 
     Private Sub PictureBoxDestinyDisplay2Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxDestinyDisplay2Close.Click
         PanelDestinyDisplay2.Visible = False
+        ButtonDestinyDisplayAll.Enabled = True
 
     End Sub
 
@@ -415,7 +416,9 @@ Partial Public Class FormDestiny
         ' Years below 2400 are taken as Christian era. A Buddhist-era year is the Christian year
         ' plus 543, so 2400 BE is 1857 CE and a modern birth year entered in Buddhist era is
         ' always 2400 or more.
-        If CType(ComboBoxBirthYear.Text, Integer) < 2400 Then
+        If Not IsNumeric(ComboBoxBirthYear.Text) Then
+            ' Text that is not a number leaves the lists as they are.
+        ElseIf CType(ComboBoxBirthYear.Text, Integer) < 2400 Then
             ' The first month item shows which language the lists are in. Conversion runs only
             ' when that language disagrees with the era of the typed year.
             If ComboBoxBirthMonth.Items(0).ToString = "มกราคม" Then

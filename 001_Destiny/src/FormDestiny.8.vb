@@ -135,8 +135,8 @@ Partial Public Class FormDestiny
             ComboBoxBirthMonth.Items(IndexConvertDataPH) = MMToMonth(MonthToMM(ComboBoxBirthMonth.Items(IndexConvertDataPH).ToString, "EN"), "TH")
         Next
 
-        ' CInt throws if the year text is empty or not a number.
-        ComboBoxBirthYear.Text = CStr(CInt(ComboBoxBirthYear.Text) + 543)
+        ' A year text that is empty or not a number is left as it is.
+        If IsNumeric(ComboBoxBirthYear.Text) Then ComboBoxBirthYear.Text = CStr(CInt(ComboBoxBirthYear.Text) + 543)
         For IndexConvertDataPH = 0 To ComboBoxBirthYear.Items.Count - 1
             ComboBoxBirthYear.Items(IndexConvertDataPH) = CStr(CInt(ComboBoxBirthYear.Items(IndexConvertDataPH)) + 543)
         Next
@@ -154,7 +154,7 @@ Partial Public Class FormDestiny
             ComboBoxBirthMonth.Items(IndexConvertDataHK) = MMToMonth(MonthToMM(ComboBoxBirthMonth.Items(IndexConvertDataHK).ToString, "TH"), "EN")
         Next
 
-        ComboBoxBirthYear.Text = CStr(CInt(ComboBoxBirthYear.Text) - 543)
+        If IsNumeric(ComboBoxBirthYear.Text) Then ComboBoxBirthYear.Text = CStr(CInt(ComboBoxBirthYear.Text) - 543)
         For IndexConvertDataHK = 0 To ComboBoxBirthYear.Items.Count - 1
             ComboBoxBirthYear.Items(IndexConvertDataHK) = CStr(CInt(ComboBoxBirthYear.Items(IndexConvertDataHK)) - 543)
         Next

@@ -74,6 +74,10 @@ Public Class ChartTests
         Click(Form.PictureBoxDestinyDisplay3Close)
         Assert.False(Form.PanelDestinyDisplay3.Visible)
         Assert.True(Form.ButtonDestinyDisplayAll.Enabled)
+        Form.ButtonDestinyDisplayAll.PerformClick()
+        Click(Form.PictureBoxDestinyDisplay2Close)
+        Form.ButtonDestinyDisplayAll.PerformClick()
+        Assert.True(Form.PanelDestinyDisplay2.Visible)
 
         SelectTab("เริ่มใหม่")
         Assert.True(Form.PanelInput.Visible And Not Form.PanelDestinyDisplay.Visible)

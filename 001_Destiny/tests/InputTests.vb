@@ -113,6 +113,10 @@ Public Class InputTests
         Assert.Equal("7", leave(Form.ComboBoxBirthConception, "07"))
         leave(Form.ComboBoxBirthConception, "13")
         Assert.True(Form.ComboBoxBirthConception.Focused)
+        leave(Form.ComboBoxBirthYear, "")
+        Assert.True(Form.ComboBoxBirthYear.Focused)
+        Click(Form.RadioButtonYearKH)
+        Assert.Equal("January", Form.ComboBoxBirthMonth.Items(0))
     End Sub
 
     ' A year below 2400 switches to the Christian era (KH) with English months, and back.

@@ -27,7 +27,13 @@ Partial Public Class FormDestiny
                     Dim _FSinput As New IO.FileStream(_DriveDATA, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
                     ' The temporary file receives every record except the deleted name's, and then
                     ' replaces the data file.
-                    Dim _FSoutput As New IO.FileStream(_NewFileEx, IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.None)
+                    Dim _FSoutput As IO.FileStream
+                    Try
+                        _FSoutput = New IO.FileStream(_NewFileEx, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
+                    Catch
+                        _FSinput.Close()
+                        Throw
+                    End Try
                     Dim srReader As New IO.StreamReader(_FSinput)
                     Dim srWriter As New IO.StreamWriter(_FSoutput)
                     Dim _ReadLine As String = ""
@@ -44,7 +50,8 @@ Partial Public Class FormDestiny
                             End If
                         Loop Until srReader.Peek() = -1
                     Catch ex As Exception
-
+                        MessageBox.Show("ไม่สามารถบันทึกข้อมูลได้", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
                     Finally
                         ' Both streams must be closed here so the writer flushes, and the files
                         ' are released, before the delete and rename below.
@@ -159,7 +166,7 @@ Partial Public Class FormDestiny
         ' The relative name is resolved against the current directory, so the directory recorded
         ' is the current one.
         Dim _File As New IO.FileInfo("RALSAVODestinyPro.EXE")
-        Dim _Path As New IO.FileStream(_RunAsDrive + "RALSAVODestinyPro.DAT", IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.None)
+        Dim _Path As New IO.FileStream(_RunAsDrive + "RALSAVODestinyPro.DAT", IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
         Dim srPath As New IO.StreamWriter(_Path)
         Try
             srPath.WriteLine(_File.DirectoryName.ToString())

@@ -72,6 +72,8 @@ Public Class PersonTests
         Form.ButtonSearchName.PerformClick()
         Assert.Equal("ไม่มีข้อมูล", Said)
 
+        ' A longer temporary file left by an earlier delete adds nothing to the names file.
+        File.WriteAllText("C:\RALSAVOOffice\TEMP.DAT", New String("x"c, 100))
         Pick("B")
         Answer(DialogResult.Yes)
         Form.ButtonDeleteName.PerformClick()

@@ -163,12 +163,12 @@ Partial Public Class FormDestiny
                 PictureBoxTianTekWaiJornSign.Image = ImageListKenthHoraSastrSign.Images(1)
                 BoolRasriKimSing = True
             End If
-            If TianTek_ThephSuRiYan(LabelRaSriMMLang.Text) = YearJorn Then
+            If TianTek_ThephSuRiYan(LabelRaSriMMLang.Text) = YY Then
                 PictureBoxTianTekYearJorn.Image = ImageListKenthHoraSastrRight.Images(1)
                 PictureBoxTianTekYearJornSign.Image = ImageListKenthHoraSastrSign.Images(1)
                 BoolRasriKimSing = True
             End If
-            If TianTek_ThephSuRiYan(LabelRaSriMMLang.Text) = MM Then
+            If TianTek_ThephSuRiYan(LabelRaSriMMLang.Text) = MonthJorn Then
                 PictureBoxTianTekMonthJorn.Image = ImageListKenthHoraSastrRight.Images(1)
                 PictureBoxTianTekMonthJornSign.Image = ImageListKenthHoraSastrSign.Images(1)
                 BoolRasriKimSing = True
@@ -209,15 +209,15 @@ Partial Public Class FormDestiny
             PictureBoxNgoyTekTT.Image = ImageListKenthHoraSastrRight.Images(1)
             BoolRasriKimSing = True
         End If
-        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = LabelCurrentRasriWaiJornLang.Text Then
+        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = LabelCurrentRasriWaiJornBon.Text Then
             PictureBoxNgoyTekWaiJorn.Image = ImageListKenthHoraSastrRight.Images(1)
             BoolRasriKimSing = True
         End If
-        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = (YearJorn) Then
+        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = YY Then
             PictureBoxNgoyTekYearJorn.Image = ImageListKenthHoraSastrRight.Images(1)
             BoolRasriKimSing = True
         End If
-        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = MM Then
+        If NgoyTek_ThephCanThra(LabelRaSriMMLang.Text) = MonthJorn Then
             PictureBoxNgoyTekMonthJorn.Image = ImageListKenthHoraSastrRight.Images(1)
             BoolRasriKimSing = True
         End If
@@ -1478,7 +1478,7 @@ Partial Public Class FormDestiny
                         If InStr(LabelCabYiThiSwy2.Text, "ไท้เอี้ยง ไท้อิม") = 0 Then
                             LabelCabYiThiSwy2.Text &= "ไหว้ไท้เอี้ยง ไท้อิม เสริมดวงให้ก้าวหน้า มีเรื่องใหม่"
                         Else
-                            LabelCabYiThiSwy2.Text &= "แก้วุ่นวายกับเพศตรงข้าม"
+                            LabelCabYiThiSwy2.Text &= "เสริมดวงให้ก้าวหน้า มีเรื่องใหม่"
                         End If
                     Else
                         If InStr(LabelCabYiThiSwy2.Text, "ไท้เอี้ยง ไท้อิม") = 0 Then

@@ -46,7 +46,7 @@ Partial Public Class FormDestiny
         ' ShowFestival, so that call must stay before it. The range ends one day before the next
         ' festival, and each year prints as the last two digits of YYYYEra's "TH" result.
         LabelDestinyAnalyzeThisMonth2.Text = "- " & _MonthBirthLargeFestival.Day.ToString & " " & MMToMonthShortness(CStr(_MonthBirthLargeFestival.Month), "TH") & " " &
-                                            Strings.Right(YYYYEra(DateAdd(DateInterval.Day, -1, _MonthBirthLargeFestival).Year.ToString, "TH"), 2) & " ถึง " & DateAdd(DateInterval.Day, -1, _NextMonthBirthLargeFestival).Day & " " &
+                                            Strings.Right(YYYYEra(_MonthBirthLargeFestival.Year.ToString, "TH"), 2) & " ถึง " & DateAdd(DateInterval.Day, -1, _NextMonthBirthLargeFestival).Day & " " &
                                             MMToMonthShortness(CStr(DateAdd(DateInterval.Day, -1, _NextMonthBirthLargeFestival).Month), "TH") & " " & Strings.Right(YYYYEra(DateAdd(DateInterval.Day, -1, _NextMonthBirthLargeFestival).Year.ToString, "TH"), 2) & " "
 
         ' Only the first matching branch adds a phrase. Each check compares this month's element

@@ -185,7 +185,7 @@ Partial Public Class FormDestiny
                     ' Everything after the first ";" is the display name, and character 13 is the
                     ' gender digit, used as the image index. A line with no ";" is shown whole.
                     ListViewName.Items.Add(Strings.Right(ReadNameLine, Len(ReadNameLine) - InStr(ReadNameLine, ";")), _
-                                           CInt(Mid(ReadNameLine, 13, 1)))
+                                           CInt(IIf(IsNumeric(Mid(ReadNameLine, 13, 1)), Mid(ReadNameLine, 13, 1), -1)))
 
                 Loop Until ReadNameIOStream.Peek = -1
             Catch ex As Exception

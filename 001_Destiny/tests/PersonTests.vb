@@ -29,6 +29,15 @@ Public Class PersonTests
         Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", Said)
         Assert.Equal({"0512254313071;สมศรี"}, File.ReadAllLines(Names))
         Assert.True(Form.PanelControlMemo1.Enabled And Form.TextBoxMemo.Enabled)
+        ' A person saved with the time left empty is listed, and so is everyone saved after.
+        Enter(Form, "6", "ธันวาคม", "2543", 0, "7", True)
+        Form.ComboBoxBirthTime.Text = ""
+        Form.TextBoxName.Text = "สมหมาย"
+        Answer(DialogResult.OK)
+        Form.ButtonSave.PerformClick()
+        Save("สมปอง", "7", "ธันวาคม", "2543", 7, True)
+        Form.ButtonName.PerformClick()
+        Assert.Equal({"สมปอง", "สมศรี", "สมหมาย"}, From i As ListViewItem In Form.ListViewName.Items Select i.Text)
     End Sub
 
     <Fact>

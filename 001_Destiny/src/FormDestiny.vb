@@ -57,6 +57,7 @@ Partial Public Class FormDestiny
         BitBlt(dest, 0, 0, Me.ClientSize.Width, Me.ClientSize.Height, src, 0, 0, SRCCOPY)
         me_gr.ReleaseHdc(src)
         gr.ReleaseHdc(dest)
+        gr.Dispose()
         Return bm
     End Function
     ''' <summary>

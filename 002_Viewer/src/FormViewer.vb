@@ -195,15 +195,16 @@ Public Class FormViewer
         m_PrintDocument = New Printing.PrintDocument
         m_PrintDocument.Print()
 ErrHandle:
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
     End Sub
 
     Private Sub ButtonSave_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSave.Click
         ' Success and error both reach ErrHandle, so the form closes after a save attempt.
         On Error GoTo ErrHandle
-        SaveFileDialogPrintImage.ShowDialog()
-        PictureBoxViewer.Image.Save(SaveFileDialogPrintImage.FileName)
+        If SaveFileDialogPrintImage.ShowDialog() = DialogResult.OK Then PictureBoxViewer.Image.Save(SaveFileDialogPrintImage.FileName)
 ErrHandle:
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
     End Sub
 

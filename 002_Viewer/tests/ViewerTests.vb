@@ -61,25 +61,37 @@ Public Class ViewerTests
         Assert.Equal(before + 1, Directory.GetFiles("PDF").Length)
     End Sub
 
+    ' Presses the save dialog's OK or Cancel button once it is open.
+    Private Shared Sub Press(ok As Boolean)
+        Dim timer As New Timer With {.Interval = 500}
+        AddHandler timer.Tick, Sub()
+                                   For Each d As Form In Application.OpenForms
+                                       If TypeOf d IsNot FormViewer AndAlso d.AcceptButton IsNot Nothing Then
+                                           timer.Stop()
+                                           If ok Then d.AcceptButton.PerformClick() Else d.CancelButton.PerformClick()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
     <Fact>
     Public Sub SavesTheImageWhereTheDialogPoints()
         Captured(120, 80).Dispose()
+        ' Cancelled, the dialog saves nothing, not even under its default name.
+        File.Delete("Image.bmp")
+        Dim f As FormViewer = Started()
+        Press(False)
+        f.ButtonSave.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.False(File.Exists("Image.bmp"))
+
         Dim target As String = Path.Combine(Path.GetTempPath(), "viewer-saved.bmp")
         File.Delete(target)
-        Dim f As FormViewer = Started()
+        f = Started()
         f.SaveFileDialogPrintImage.FileName = target
-        ' Accept the save dialog once it is open.
-        Dim accept As New Timer With {.Interval = 500}
-        AddHandler accept.Tick, Sub()
-                                    For Each d As Form In Application.OpenForms
-                                        If d IsNot f AndAlso d.AcceptButton IsNot Nothing Then
-                                            accept.Stop()
-                                            d.AcceptButton.PerformClick()
-                                            Exit For
-                                        End If
-                                    Next
-                                End Sub
-        accept.Start()
+        Press(True)
         f.ButtonSave.PerformClick()
         Assert.True(f.IsDisposed)
         Using saved As Image = Image.FromFile(target)
